@@ -1,0 +1,87 @@
+Public Class Form1
+    Private Const CryptoKey As String = "<CRYPTO_KEY>"
+    Dim fn As String
+
+    Private Sub LadenToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LadenToolStripMenuItem1.Click
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Read_File(OpenFileDialog1.FileName, False)
+            ' fn is set only after a successful read and is the default name in the save dialogs.
+            fn = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub LadenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LadenToolStripMenuItem.Click
+        ' The dialog is shared, so a later plain load still opens with this filter.
+        OpenFileDialog1.Filter = "CFG-Dateien (*.cfg)|*.cfg|Alle Dateien (*.*)|*.*"
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Read_File(OpenFileDialog1.FileName, True)
+            fn = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub Read_File(filename As String, Crypted As Boolean)
+        Dim objReader As System.IO.StreamReader
+        objReader = IO.File.OpenText(filename)
+        TextBox1.Text = ""
+        Dim line As String = Nothing
+        Dim i As Integer = 0
+        Dim j As Integer = 0
+        Do While objReader.Peek() <> -1
+            ' Read a line in the text file and write it into the textbox
+            line = objReader.ReadLine()
+            ' Comparing with Nothing also matches an empty string, so blank lines are skipped and
+            ' are not shown in the text box.
+            If line <> Nothing Then
+                ' Decrypt line if requested
+                If Crypted = True Then
+                    line = Crypto.DecryptText(line, CryptoKey)
+                End If
+                ' Add linebreak    
+                If j > 0 Then
+                    TextBox1.AppendText(vbCrLf)
+                End If
+                ' j counts the lines already shown, so a break goes only between lines and the
+                ' text never ends with an empty line.
+                j = j + 1
+                TextBox1.AppendText(line)
+              End If
+        Loop
+        ' Close open text-file
+        objReader.Close()
+    End Sub
+
+    Private Sub SpeichernToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripMenuItem1.Click
+        SaveFileDialog1.FileName = fn
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Save_File(SaveFileDialog1.FileName, False)
+        End If
+    End Sub
+
+    Private Sub SpeichernToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripMenuItem.Click
+        SaveFileDialog1.FileName = fn
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Save_File(SaveFileDialog1.FileName, True)
+        End If
+    End Sub
+
+    Private Sub Save_File(Filename As String, Crypted As Boolean)
+        Dim objWriter As IO.StreamWriter
+        Dim tmp As String
+        ' False overwrites the file instead of appending to it.
+        objWriter = My.Computer.FileSystem.OpenTextFileWriter(Filename, False)
+        For i As Integer = 0 To TextBox1.Lines.Count - 1
+            tmp = TextBox1.Lines(i)
+            If Crypted = True Then
+                ' Each line is encrypted on its own, which matches Read_File decrypting line by
+                ' line.
+                tmp = Crypto.EncryptText(tmp, CryptoKey)
+            End If
+            objWriter.WriteLine(tmp)
+        Next
+        objWriter.Close()
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
