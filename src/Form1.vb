@@ -26,28 +26,29 @@ Public Class Form1
         Dim line As String = Nothing
         Dim i As Integer = 0
         Dim j As Integer = 0
-        Do While objReader.Peek() <> -1
-            ' Read a line in the text file and write it into the textbox
-            line = objReader.ReadLine()
-            ' Comparing with Nothing also matches an empty string, so blank lines are skipped and
-            ' are not shown in the text box.
-            If line <> Nothing Then
-                ' Decrypt line if requested
-                If Crypted = True Then
-                    line = Crypto.DecryptText(line, CryptoKey)
-                End If
-                ' Add linebreak    
-                If j > 0 Then
-                    TextBox1.AppendText(vbCrLf)
-                End If
-                ' j counts the lines already shown, so a break goes only between lines and the
-                ' text never ends with an empty line.
-                j = j + 1
-                TextBox1.AppendText(line)
-              End If
-        Loop
-        ' Close open text-file
-        objReader.Close()
+        Try
+            Do While objReader.Peek() <> -1
+                ' Read a line in the text file and write it into the textbox
+                line = objReader.ReadLine()
+                ' Blank lines stay in a plain file; in an encrypted file they hold no text and are skipped.
+                If Crypted = False OrElse line <> Nothing Then
+                    ' Decrypt line if requested
+                    If Crypted = True Then
+                        line = Crypto.DecryptText(line, CryptoKey)
+                    End If
+                    ' Add linebreak    
+                    If j > 0 Then
+                        TextBox1.AppendText(vbCrLf)
+                    End If
+                    ' j counts the lines already shown, so a break goes only between lines.
+                    j = j + 1
+                    TextBox1.AppendText(line)
+                  End If
+            Loop
+        Finally
+            ' Close open text-file, also when a line can't be decrypted
+            objReader.Close()
+        End Try
     End Sub
 
     Private Sub SpeichernToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripMenuItem1.Click

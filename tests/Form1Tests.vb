@@ -16,7 +16,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub PlainSaveAndLoadSkipsBlankLines()
+    Public Sub PlainSaveAndLoadKeepsBlankLines()
         Dim path As String = IO.Path.GetTempFileName()
         Using form As New Form1()
             form.TextBox1.Text = "erste Zeile" & vbCrLf & vbCrLf & "zweite Zeile"
@@ -24,7 +24,7 @@ Public Class Form1Tests
             Assert.Equal({"erste Zeile", "", "zweite Zeile"}, IO.File.ReadAllLines(path))
             form.TextBox1.Text = "alt"
             CallFileMethod(form, "Read_File", path, False)
-            Assert.Equal("erste Zeile" & vbCrLf & "zweite Zeile", form.TextBox1.Text)
+            Assert.Equal("erste Zeile" & vbCrLf & vbCrLf & "zweite Zeile", form.TextBox1.Text)
         End Using
     End Sub
 
