@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.DateiiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VerschlpsselteDateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LadenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -41,7 +41,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiiToolStripMenuItem, Me.VerschlpsselteDateiToolStripMenuItem, Me.UnverschlüsselteDateiToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.VerschlpsselteDateiToolStripMenuItem, Me.UnverschlüsselteDateiToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(4, 2, 0, 2)
@@ -49,12 +49,12 @@ Partial Class Form1
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'DateiiToolStripMenuItem
+        'DateiToolStripMenuItem
         '
-        Me.DateiiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BeendenToolStripMenuItem})
-        Me.DateiiToolStripMenuItem.Name = "DateiiToolStripMenuItem"
-        Me.DateiiToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
-        Me.DateiiToolStripMenuItem.Text = "&Datei"
+        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BeendenToolStripMenuItem})
+        Me.DateiToolStripMenuItem.Name = "DateiToolStripMenuItem"
+        Me.DateiToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
+        Me.DateiToolStripMenuItem.Text = "&Datei"
         '
         'BeendenToolStripMenuItem
         '
@@ -133,7 +133,7 @@ Partial Class Form1
     End Sub
 
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents DateiiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DateiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents BeendenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents VerschlpsselteDateiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents LadenToolStripMenuItem As ToolStripMenuItem
