@@ -26,7 +26,7 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VerschlpsselteDateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VerschlüsselteDateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LadenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SpeichernToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UnverschlüsselteDateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -41,7 +41,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.VerschlpsselteDateiToolStripMenuItem, Me.UnverschlüsselteDateiToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.VerschlüsselteDateiToolStripMenuItem, Me.UnverschlüsselteDateiToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(4, 2, 0, 2)
@@ -62,12 +62,12 @@ Partial Class Form1
         Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.BeendenToolStripMenuItem.Text = "Beenden"
         '
-        'VerschlpsselteDateiToolStripMenuItem
+        'VerschlüsselteDateiToolStripMenuItem
         '
-        Me.VerschlpsselteDateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LadenToolStripMenuItem, Me.SpeichernToolStripMenuItem})
-        Me.VerschlpsselteDateiToolStripMenuItem.Name = "VerschlpsselteDateiToolStripMenuItem"
-        Me.VerschlpsselteDateiToolStripMenuItem.Size = New System.Drawing.Size(122, 20)
-        Me.VerschlpsselteDateiToolStripMenuItem.Text = "Verschlüsselte Datei"
+        Me.VerschlüsselteDateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LadenToolStripMenuItem, Me.SpeichernToolStripMenuItem})
+        Me.VerschlüsselteDateiToolStripMenuItem.Name = "VerschlüsselteDateiToolStripMenuItem"
+        Me.VerschlüsselteDateiToolStripMenuItem.Size = New System.Drawing.Size(122, 20)
+        Me.VerschlüsselteDateiToolStripMenuItem.Text = "Verschlüsselte Datei"
         '
         'LadenToolStripMenuItem
         '
@@ -135,7 +135,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents DateiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents BeendenToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents VerschlpsselteDateiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VerschlüsselteDateiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents LadenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SpeichernToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents UnverschlüsselteDateiToolStripMenuItem As ToolStripMenuItem
