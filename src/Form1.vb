@@ -24,7 +24,6 @@ Public Class Form1
         objReader = IO.File.OpenText(filename)
         TextBox1.Text = ""
         Dim line As String = Nothing
-        Dim i As Integer = 0
         Dim j As Integer = 0
         Try
             Do While objReader.Peek() <> -1
