@@ -35,14 +35,14 @@ Public Class Form1
                     If Crypted = True Then
                         line = Crypto.DecryptText(line, CryptoKey)
                     End If
-                    ' Add linebreak    
+                    ' Add linebreak
                     If j > 0 Then
                         TextBox1.AppendText(vbCrLf)
                     End If
                     ' j counts the lines already shown, so a break goes only between lines.
                     j = j + 1
                     TextBox1.AppendText(line)
-                  End If
+                End If
             Loop
         Finally
             ' Close open text-file, also when a line can't be decrypted
